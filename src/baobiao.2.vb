@@ -14,4 +14,24 @@ Partial Public Class baobiao
     End Sub
     Private Sub zsumcl()
     End Sub
+
+    ''' <summary>
+    ''' Exports the grid to a new Excel workbook: the visible columns' header texts in the first row,
+    ''' each grid row's values below, then shows Excel.
+    ''' </summary>
+    Public Sub DcExcel(ByVal dgv As DataGridView)
+        Dim xlApp As New Excel.Application
+        Dim xlSheet As Excel.Worksheet = xlApp.Workbooks.Add().ActiveSheet
+        Dim col As Integer = 0
+        For Each column As DataGridViewColumn In dgv.Columns
+            If column.Visible Then
+                col = col + 1
+                xlSheet.Cells(1, col) = column.HeaderText
+                For row As Integer = 0 To dgv.Rows.Count - 1
+                    xlSheet.Cells(row + 2, col) = dgv.Rows(row).Cells(column.Index).Value
+                Next
+            End If
+        Next
+        xlApp.Visible = True
+    End Sub
 End Class
