@@ -1,0 +1,47 @@
+#!/usr/bin/env bash
+# Builds the program and its stand-ins, starts what they need (the hosts entry for sql.example,
+# PostgreSQL, the SQL Server stand-in, a display where there is none), then runs the tests
+# (bash run.sh test) or the program (bash run.sh start).
+set -euo pipefail
+cd "$(dirname "$0")"
+here=$PWD
+
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v xcalc >/dev/null || ! command -v pg_ctlcluster >/dev/null; then
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libgdiplus xvfb xauth x11-apps postgresql fonts-droid-fallback >/dev/null
+fi
+
+# The setting that points the program's SQL Server, sql.example, at this machine.
+grep -q "sql\.example" /etc/hosts || echo "127.0.0.1 sql.example" >> /etc/hosts
+
+# PostgreSQL, with a role and a database of the SQL Server stand-in's own.
+pg_ctlcluster $(pg_lsclusters -h | awk 'NR==1 {print $1, $2}') start 2>/dev/null || true
+psql() { su postgres -c "psql -qtAc \"$1\""; }
+[ "$(psql "select 1 from pg_roles where rolname='selrario'")" = 1 ] || psql "create role selrario login password 'selrario'"
+[ "$(psql "select 1 from pg_database where datname='selrario'")" = 1 ] || psql "create database selrario owner selrario"
+
+for project in stubs/SqlServer stubs/iexplore stubs/calc src tests; do
+  dotnet build -nologo -v q "$project" >/dev/null || dotnet build -nologo -v q "$project"
+done
+
+# The SQL Server stand-in on 127.0.0.1:1433, unless one is running already.
+if ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
+  dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll src/db/schema.sql \
+    "Host=127.0.0.1;Username=selrario;Password=selrario;Database=selrario" >/tmp/sqlserver-stand-in.log 2>&1 &
+  trap "kill $! 2>/dev/null" EXIT
+  for _ in $(seq 60); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
+fi
+
+# iexplore.exe and calc: the host programs' stand-ins.
+export PATH="$here/stubs/path:$PATH"
+display() { if [ -n "${DISPLAY:-}" ]; then "$@"; else xvfb-run -a -s "-screen 0 1280x1024x24" "$@"; fi; }
+
+case "${1:-test}" in
+  test)
+    cd tests/bin/Debug/net48
+    display mono "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
+      selrario.Tests.dll --inprocess --noheader ;;
+  start)
+    cd src/bin/Debug/net48
+    display mono selrario.exe ;;
+esac
