@@ -15,7 +15,7 @@ fi
 grep -q "sql\.example" /etc/hosts || echo "127.0.0.1 sql.example" >> /etc/hosts
 
 # PostgreSQL, with a role and a database of the SQL Server stand-in's own.
-pg_ctlcluster $(pg_lsclusters -h | awk 'NR==1 {print $1, $2}') start 2>/dev/null || true
+pg_ctlcluster $(pg_lsclusters -h | awk 'NR==1 {print $1, $2}') start >/dev/null 2>&1 || true
 psql() { su postgres -c "psql -qtAc \"$1\""; }
 [ "$(psql "select 1 from pg_roles where rolname='selrario'")" = 1 ] || psql "create role selrario login password 'selrario'"
 [ "$(psql "select 1 from pg_database where datname='selrario'")" = 1 ] || psql "create database selrario owner selrario"

@@ -1,0 +1,132 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's own forms as a person would: the message loop runs while a form waits for
+''' its timer, each modal form is answered from a timer while the click that showed it waits, and
+''' each test ends with every form closed, so that the next one starts as the program does.
+''' </summary>
+Public MustInherit Class Ui
+
+    Friend Shared ReadOnly Property Forms As Global.selrario.My.MyProject.MyForms
+        Get
+            Return Global.selrario.My.MyProject.Forms
+        End Get
+    End Property
+
+    <TearDown>
+    Public Sub CloseAllForms()
+        For Each form As PropertyInfo In Forms.GetType().GetProperties()
+            form.SetValue(Forms, Nothing)
+        Next
+    End Sub
+
+    Protected Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim deadline As Date = Now.AddSeconds(30)
+        Do Until condition()
+            If Now > deadline Then Throw New TimeoutException()
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a button as a person does: its tab is brought to the front first.
+    ''' </summary>
+    Protected Shared Sub Click(ByVal button As Button)
+        Dim parent As Control = button.Parent
+        While parent IsNot Nothing
+            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = parent
+            parent = parent.Parent
+        End While
+        Application.DoEvents()
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Runs action; each modal form that it shows is handed to reply once it is on screen.
+    ''' </summary>
+    Protected Shared Sub Modal(ByVal action As Action, ByVal reply As Action(Of Form))
+        Dim answered As New HashSet(Of Form)
+        Dim timer As New Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   For Each form As Form In Application.OpenForms.OfType(Of Form)().ToList()
+                                       If form.Modal AndAlso form.Visible AndAlso answered.Add(form) Then reply(form)
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs action, answering each message box that it shows with reply; gives their texts.
+    ''' </summary>
+    Protected Shared Function Answer(ByVal action As Action, Optional ByVal reply As DialogResult = DialogResult.OK) As String
+        Dim texts As New List(Of String)
+        Modal(action, Sub(box)
+                          texts.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                          box.DialogResult = reply
+                      End Sub)
+        Return String.Join(vbLf, texts)
+    End Function
+
+    ''' <summary>
+    ''' Registers an account through reg, starting from the login form; gives what reg said.
+    ''' </summary>
+    Protected Shared Function Register(ByVal name As String, Optional ByVal password As String = "pass1", Optional ByVal again As String = "pass1", Optional ByVal email As String = "a@b.cn", Optional ByVal wrongSum As Boolean = False) As String
+        Forms.LoginForm1.Show()
+        Click(Forms.LoginForm1.Button1)
+        Dim reg As reg = Forms.reg
+        WaitFor(Function() reg.Visible)
+        reg.username.Text = name
+        reg.userpass.Text = password
+        reg.userpass1.Text = again
+        reg.email.Text = email
+        reg.yanzheng.Text = Val(reg.jiashu1.Text) + Val(reg.jiashu2.Text) + If(wrongSum, 1, 0)
+        Return Answer(Sub() Click(reg.Button1))
+    End Function
+
+    Protected Shared Function NewName() As String
+        Return "u" & Guid.NewGuid().ToString("N").Substring(0, 12)
+    End Function
+
+    ''' <summary>
+    ''' Signs in from the login form; gives what it said.
+    ''' </summary>
+    Protected Shared Function SignIn(ByVal name As String, ByVal password As String) As String
+        Forms.LoginForm1.Show()
+        Forms.LoginForm1.UsernameTextBox.Text = name
+        Forms.LoginForm1.PasswordTextBox.Text = password
+        Return Answer(Sub() Click(Forms.LoginForm1.OK))
+    End Function
+
+    ''' <summary>
+    ''' A new account, registered and signed in, with main's header filled in; gives its name.
+    ''' </summary>
+    Protected Shared Function NewUser() As String
+        Dim name As String = NewName()
+        Register(name)
+        SignIn(name, "pass1")
+        WaitFor(Function() Forms.main.Visible AndAlso Not Forms.main.Timer1.Enabled)
+        Return name
+    End Function
+
+    ''' <summary>
+    ''' Reads the database that the program writes, through its own connection string.
+    ''' </summary>
+    Protected Shared Function Rows(ByVal sql As String, ByVal ParamArray values As Object()) As DataTable
+        Dim table As New DataTable
+        Using connection As New SqlConnection(New Conn().Ret(""))
+            Dim adapter As New SqlDataAdapter(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                adapter.SelectCommand.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            adapter.Fill(table)
+        End Using
+        Return table
+    End Function
+End Class
