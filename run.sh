@@ -6,9 +6,11 @@ set -euo pipefail
 cd "$(dirname "$0")"
 here=$PWD
 
-if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v xcalc >/dev/null || ! command -v pg_ctlcluster >/dev/null; then
+# Debian's packages: Mono, a display with a window manager, PostgreSQL, xcalc and a Chinese font.
+if ! command -v mono xvfb-run openbox xcalc pg_ctlcluster >/dev/null; then
   apt-get update -qq
-  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete libgdiplus xvfb xauth x11-apps postgresql fonts-droid-fallback >/dev/null
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends mono-complete libgdiplus \
+    xvfb xauth openbox x11-apps postgresql fonts-droid-fallback >/dev/null
 fi
 
 # The setting that points the program's SQL Server, sql.example, at this machine.
@@ -34,12 +36,15 @@ fi
 
 # iexplore.exe and calc: the host programs' stand-ins.
 export PATH="$here/stubs/path:$PATH"
-display() { if [ -n "${DISPLAY:-}" ]; then "$@"; else xvfb-run -a -s "-screen 0 1280x1024x24" "$@"; fi; }
+display() {
+  if [ -n "${DISPLAY:-}" ]; then "$@"
+  else xvfb-run -a -s "-screen 0 1280x1024x24" sh -c 'openbox >/dev/null 2>&1 & sleep 1; "$@"' display "$@"; fi
+}
 
 case "${1:-test}" in
   test)
     cd tests/bin/Debug/net48
-    display mono "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
+    display mono --debug "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
       selrario.Tests.dll --inprocess --noheader ;;
   start)
     cd src/bin/Debug/net48

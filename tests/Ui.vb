@@ -44,6 +44,13 @@ Public MustInherit Class Ui
     End Sub
 
     ''' <summary>
+    ''' Clicks the content of a grid's cell.
+    ''' </summary>
+    Protected Shared Sub CellClick(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>
     ''' Runs action; each modal form that it shows is handed to reply once it is on screen.
     ''' </summary>
     Protected Shared Sub Modal(ByVal action As Action, ByVal reply As Action(Of Form))
