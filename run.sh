@@ -45,7 +45,7 @@ case "${1:-test}" in
   test)
     cd tests/bin/Debug/net48
     display mono --debug "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
-      selrario.Tests.dll --inprocess --noheader ;;
+      selrario.Tests.dll --inprocess --noheader "${@:2}" ;;
   start)
     cd src/bin/Debug/net48
     display mono selrario.exe ;;

@@ -45,7 +45,7 @@ Public Class szlist
 
 
     Sub showcl()  '载入收支数据    
-        szDGV.DataSource = ""
+        szDGV.DataSource = Nothing
         Dim cmd As New SqlCommand
         sqlConnection1.Open()
         ' Both bounds are the chosen days at midnight, so a userdate with a later time on the Dt2

@@ -16,6 +16,9 @@ Public MustInherit Class Ui
 
     <TearDown>
     Public Sub CloseAllForms()
+        For Each form As Form In Application.OpenForms.OfType(Of Form)().ToList()
+            form.Dispose()
+        Next
         For Each form As PropertyInfo In Forms.GetType().GetProperties()
             form.SetValue(Forms, Nothing)
         Next
@@ -55,10 +58,18 @@ Public MustInherit Class Ui
     ''' </summary>
     Protected Shared Sub Modal(ByVal action As Action, ByVal reply As Action(Of Form))
         Dim answered As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Dim timer As New Timer With {.Interval = 20}
         AddHandler timer.Tick, Sub()
                                    For Each form As Form In Application.OpenForms.OfType(Of Form)().ToList()
-                                       If form.Modal AndAlso form.Visible AndAlso answered.Add(form) Then reply(form)
+                                       If form.Modal AndAlso form.Visible AndAlso answered.Add(form) Then
+                                           Try
+                                               reply(form)
+                                           Catch ex As Exception
+                                               failure = If(failure, ex)
+                                               form.Close()
+                                           End Try
+                                       End If
                                    Next
                                End Sub
         timer.Start()
@@ -67,6 +78,7 @@ Public MustInherit Class Ui
         Finally
             timer.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw New Exception("A modal form's answer failed.", failure)
     End Sub
 
     ''' <summary>
@@ -75,6 +87,7 @@ Public MustInherit Class Ui
     Protected Shared Function Answer(ByVal action As Action, Optional ByVal reply As DialogResult = DialogResult.OK) As String
         Dim texts As New List(Of String)
         Modal(action, Sub(box)
+                          If box.GetType().Name <> "MessageBoxForm" Then Exit Sub
                           texts.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                           box.DialogResult = reply
                       End Sub)
