@@ -1869,7 +1869,6 @@ Partial Class baobiao
         '
         'tongji
         '
-        Me.tongji.Enabled = False
         Me.tongji.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.tongji.Location = New System.Drawing.Point(3, 11)
         Me.tongji.Name = "tongji"

@@ -154,6 +154,9 @@ Public Class MainWindow
         Assert.That(Printed(Sub() Click(main.Button8)), [Is].EqualTo("iexplore.exe http://www.homefinance.example"))
         Assert.That(Printed(Sub() Click(main.Button10)), [Is].EqualTo("iexplore.exe http://www.homefinance.example/pages/Index/Main.aspx?type=4"))
         Assert.That(Printed(Sub() main.小富婆理财ToolStripMenuItem.PerformClick()), [Is].EqualTo("iexplore.exe http://www.homefinance.example/bbs"))
+        Click(main.Button3)
+        Dim link As LinkLabel = Forms.baobiao.LinkLabel1
+        Assert.That(Printed(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})), [Is].EqualTo("iexplore.exe http://www.cynemex.example"))
         Dim before As Integer = Process.GetProcessesByName("xcalc").Length
         Click(main.Button7)
         WaitFor(Function() Process.GetProcessesByName("xcalc").Length > before)
