@@ -44,7 +44,7 @@ display() {
 case "${1:-test}" in
   test)
     cd tests/bin/Debug/net48
-    display mono --debug "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
+    display timeout 30m mono --debug "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
       selrario.Tests.dll --inprocess --noheader "${@:2}" ;;
   start)
     cd src/bin/Debug/net48

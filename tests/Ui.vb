@@ -14,8 +14,38 @@ Public MustInherit Class Ui
         End Get
     End Property
 
+    Private unanswered As String
+    Private watchdog As Timer
+
+    ''' <summary>
+    ''' A modal form that nothing answers within 15 seconds would hold the test forever: it is
+    ''' closed, and the test fails.
+    ''' </summary>
+    <SetUp>
+    Public Sub WatchModalForms()
+        Dim seen As New Dictionary(Of Form, Date)
+        unanswered = Nothing
+        watchdog = New Timer With {.Interval = 1000}
+        AddHandler watchdog.Tick, Sub()
+                                      For Each form As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                                          If Not seen.ContainsKey(form) Then seen(form) = Now
+                                          If Now - seen(form) > TimeSpan.FromSeconds(15) Then
+                                              unanswered = form.Text
+                                              form.Close()
+                                          End If
+                                      Next
+                                  End Sub
+        watchdog.Start()
+    End Sub
+
     <TearDown>
-    Public Sub CloseAllForms()
+    Public Sub FailOnUnansweredModalForms()
+        watchdog.Dispose()
+        CloseAllForms()
+        If unanswered IsNot Nothing Then Assert.Fail("Nothing answered the modal form " & unanswered)
+    End Sub
+
+    Protected Shared Sub CloseAllForms()
         For Each form As Form In Application.OpenForms.OfType(Of Form)().ToList()
             form.Dispose()
         Next
