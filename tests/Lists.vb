@@ -34,10 +34,6 @@ Public Class Lists
         Return szlist
     End Function
 
-    Private Shared Sub Entry(ByVal name As String, ByVal day As Date, ByVal shouru As Double, ByVal zhichu As Double)
-        Rows("INSERT shouzhi (nameid,userdate,shouru,zhichu,xiangmu,memo) VALUES (@p0,@p1,@p2,@p3,N'工资','')", name, day, shouru, zhichu)
-    End Sub
-
     <Test>
     Public Sub TheEntryListShowsTheLast30DaysWithTheirTotalsAndAllEntries()
         Dim name As String = NewUser()

@@ -11,10 +11,6 @@ Public Class Reports
         Return baobiao
     End Function
 
-    Private Shared Sub Entry(ByVal name As String, ByVal day As Date, ByVal shouru As Double, ByVal zhichu As Double, ByVal xiangmu As String)
-        Rows("INSERT shouzhi (nameid,userdate,shouru,zhichu,xiangmu,memo) VALUES (@p0,@p1,@p2,@p3,@p4,'')", name, day, shouru, zhichu, xiangmu)
-    End Sub
-
     <Test>
     Public Sub TheQueryIsNarrowedByTypeAndCategoryWithItsSumAndAllIsListed()
         Dim name As String = NewUser()

@@ -179,4 +179,11 @@ Public MustInherit Class Ui
         End Using
         Return table
     End Function
+
+    ''' <summary>
+    ''' An entry in the database, as the program stores one.
+    ''' </summary>
+    Protected Shared Sub Entry(ByVal name As String, ByVal day As Date, ByVal shouru As Double, ByVal zhichu As Double, Optional ByVal xiangmu As String = "工资")
+        Rows("INSERT shouzhi (nameid,userdate,shouru,zhichu,xiangmu,memo) VALUES (@p0,@p1,@p2,@p3,@p4,'')", name, day, shouru, zhichu, xiangmu)
+    End Sub
 End Class
