@@ -10,7 +10,6 @@ Public Class Dialog1
     Protected id As Object
 
     Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        id = Nothing
         ErrorProvider1.Clear()
         TextBox1.Text = "0.00"
         TextBox2.Text = ""

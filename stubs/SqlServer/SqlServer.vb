@@ -204,12 +204,16 @@ Module SqlServer
         If nameLength = &HFFFF Then read.ReadUInt16() Else read.ReadBytes(nameLength * 2)
         read.ReadUInt16()
         Dim values As New List(Of NpgsqlParameter)
-        While read.BaseStream.Position < message.Length
-            Dim name As String = Encoding.Unicode.GetString(read.ReadBytes(read.ReadByte() * 2))
-            read.ReadByte()
-            Dim value As Object = ReadValue(read)
-            values.Add(New NpgsqlParameter(name, NpgsqlDbType.Unknown) With {.Value = value})
-        End While
+        Try
+            While read.BaseStream.Position < message.Length
+                Dim name As String = Encoding.Unicode.GetString(read.ReadBytes(read.ReadByte() * 2))
+                read.ReadByte()
+                Dim value As Object = ReadValue(read)
+                values.Add(New NpgsqlParameter(name, NpgsqlDbType.Unknown) With {.Value = value})
+            End While
+        Catch ex As NotSupportedException
+            Return Failure(ex.Message, True)
+        End Try
         Dim sql As String = values(0).Value
         values.RemoveRange(0, Math.Min(2, values.Count))
         Return Run(db, sql, values, True)
@@ -291,27 +295,33 @@ Module SqlServer
                     If Not results Then Done(reply, statementDone, &H10 Or If(rpc, 1, 0), &HC3, Math.Max(rows.RecordsAffected, 0))
                 End Using
             End Using
-        Catch ex As Exception When TypeOf ex Is PostgresException Or TypeOf ex Is NotSupportedException
-            reply = New BinaryWriter(New MemoryStream)
-            Dim problem As New BinaryWriter(New MemoryStream)
-            problem.Write(50000)
-            problem.Write(CByte(1))
-            problem.Write(CByte(16))
-            Dim text As String = If(TypeOf ex Is PostgresException, CType(ex, PostgresException).MessageText, ex.Message)
-            problem.Write(CUShort(text.Length))
-            problem.Write(Encoding.Unicode.GetBytes(text))
-            BVarChar(problem, "sql.example")
-            BVarChar(problem, "")
-            problem.Write(1)
-            Token(reply, &HAA, problem)
-            Done(reply, If(rpc, &HFE, &HFD), 2, 0, 0)
-            Return reply
+        Catch ex As PostgresException
+            Return Failure(ex.MessageText, rpc)
         End Try
         If rpc Then
             reply.Write(CByte(&H79))
             reply.Write(0)
             Done(reply, &HFE, 0, &HE0, 0)
         End If
+        Return reply
+    End Function
+
+    ''' <summary>
+    ''' An error as SQL Server sends one, ending the batch or the procedure.
+    ''' </summary>
+    Function Failure(ByVal text As String, ByVal rpc As Boolean) As BinaryWriter
+        Dim reply As New BinaryWriter(New MemoryStream)
+        Dim problem As New BinaryWriter(New MemoryStream)
+        problem.Write(50000)
+        problem.Write(CByte(1))
+        problem.Write(CByte(16))
+        problem.Write(CUShort(text.Length))
+        problem.Write(Encoding.Unicode.GetBytes(text))
+        BVarChar(problem, "sql.example")
+        BVarChar(problem, "")
+        problem.Write(1)
+        Token(reply, &HAA, problem)
+        Done(reply, If(rpc, &HFE, &HFD), 2, 0, 0)
         Return reply
     End Function
 
