@@ -53,6 +53,7 @@ Partial Class Dialog1
         Me.RadioButton1.Checked = True
         Me.RadioButton1.Location = New System.Drawing.Point(60, 40)
         Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Size = New System.Drawing.Size(53, 16)
         Me.RadioButton1.TabIndex = 1
         Me.RadioButton1.TabStop = True
         Me.RadioButton1.Text = "支 出"
@@ -62,6 +63,7 @@ Partial Class Dialog1
         Me.RadioButton2.AutoSize = True
         Me.RadioButton2.Location = New System.Drawing.Point(140, 40)
         Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Size = New System.Drawing.Size(53, 16)
         Me.RadioButton2.TabIndex = 2
         Me.RadioButton2.Text = "收 入"
         '
