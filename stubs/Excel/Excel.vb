@@ -51,10 +51,10 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         Friend Function ToText() As String
             Dim text As New Text.StringBuilder
-            If values.Count = 0 Then Return ""
-            For row As Integer = 1 To values.Keys.Max(Function(p) p.Y)
+            Dim columns As Integer = values.Keys.Select(Function(p) p.X).DefaultIfEmpty().Max()
+            For row As Integer = 1 To values.Keys.Select(Function(p) p.Y).DefaultIfEmpty().Max()
                 Dim cells As New List(Of String)
-                For column As Integer = 1 To values.Keys.Max(Function(p) p.X)
+                For column As Integer = 1 To columns
                     cells.Add(Convert.ToString(Item(row, column)))
                 Next
                 text.AppendLine(String.Join(vbTab, cells))
