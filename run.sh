@@ -16,11 +16,24 @@ fi
 # The setting that points the program's SQL Server, sql.example, at this machine.
 grep -q "sql\.example" /etc/hosts || echo "127.0.0.1 sql.example" >> /etc/hosts
 
-# PostgreSQL, with a role and a database of the SQL Server stand-in's own.
-pg_ctlcluster $(pg_lsclusters -h | awk 'NR==1 {print $1, $2}') start >/dev/null 2>&1 || true
-psql() { su postgres -c "psql -qtAc \"$1\""; }
-[ "$(psql "select 1 from pg_roles where rolname='selrario'")" = 1 ] || psql "create role selrario login password 'selrario'"
-[ "$(psql "select 1 from pg_database where datname='selrario'")" = 1 ] || psql "create database selrario owner selrario"
+# PostgreSQL: a cluster of the SQL Server stand-in's own, reached only by its socket in $pg (a new
+# folder for the tests, a lasting one for the program), so that no other cluster's state can stop it.
+pgbin=$(ls -d /usr/lib/postgresql/*/bin | sort -V | tail -1)
+pg=/var/lib/postgresql/selrario
+[ "${1:-test}" = test ] && pg=$(mktemp -d /tmp/selrario-pg.XXXXXX)
+mkdir -p "$pg" && chown postgres "$pg"
+as_postgres() { runuser -u postgres -- "$@"; }
+[ -f "$pg/data/PG_VERSION" ] || as_postgres "$pgbin/initdb" -A trust -U selrario -D "$pg/data" >/dev/null
+# At the end, what this run started stops again, and the tests' folder goes.
+started= stand_in=
+trap '[ -z "$stand_in" ] || kill $stand_in 2>/dev/null
+  [ -z "$started" ] || as_postgres "$pgbin/pg_ctl" -D "$pg/data" -m fast stop >/dev/null
+  [[ "$pg" != /tmp/* ]] || rm -rf "$pg"' EXIT
+if ! pg_isready -q -h "$pg"; then
+  as_postgres "$pgbin/pg_ctl" -D "$pg/data" -l "$pg/log" -o "-k $pg -c listen_addresses=''" -w start >/dev/null
+  started=yes
+fi
+"$pgbin/createdb" -h "$pg" -U selrario selrario 2>/dev/null || true
 
 for project in stubs/SqlServer stubs/iexplore stubs/calc src tests; do
   dotnet build -nologo -v q "$project" >/dev/null || dotnet build -nologo -v q "$project"
@@ -29,8 +42,8 @@ done
 # The SQL Server stand-in on 127.0.0.1:1433, unless one is running already.
 if ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
   dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll src/db/schema.sql \
-    "Host=127.0.0.1;Username=selrario;Password=selrario;Database=selrario" >/tmp/sqlserver-stand-in.log 2>&1 &
-  trap "kill $! 2>/dev/null" EXIT
+    "Host=$pg;Username=selrario;Database=selrario" >/tmp/sqlserver-stand-in.log 2>&1 &
+  stand_in=$!
   for _ in $(seq 60); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
 fi
 
