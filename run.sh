@@ -7,7 +7,7 @@ cd "$(dirname "$0")"
 here=$PWD
 
 # Debian's packages: Mono, a display with a window manager, PostgreSQL, xcalc and a Chinese font.
-if ! command -v mono xvfb-run openbox xcalc pg_ctlcluster >/dev/null; then
+if ! command -v mono xvfb-run openbox xcalc >/dev/null || ! compgen -G "/usr/lib/postgresql/*/bin/initdb" >/dev/null; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-upgrade mono-complete libgdiplus \
     xvfb xauth openbox x11-apps postgresql fonts-droid-fallback >/dev/null
