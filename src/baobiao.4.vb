@@ -161,6 +161,7 @@ Partial Public Class baobiao
             tx_del()
         Catch
             MsgBox("请选择需要删除的记录！!")
+            sqlConnection1.Close()
         Finally
 
         End Try

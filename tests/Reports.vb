@@ -130,6 +130,11 @@ Public Class Reports
         Assert.That(baobiao.tx_grid.Rows.Count, [Is].EqualTo(0))
         Assert.That(Rows("select * from tixing where tx_nameid=@p0 and tx_title=N'当前'", name).Rows.Count, [Is].EqualTo(0))
         Assert.That(Answer(Sub() Click(baobiao.Button7)), [Is].EqualTo("请选择需要删除的记录！!"))
+        baobiao.tx_title.Text = "又一个"
+        baobiao.tx_dt.Value = Today
+        Assert.That(Answer(Sub() Click(baobiao.Button4)), [Is].EqualTo("提醒保存成功！"))
+        Click(baobiao.Button5)
+        Assert.That(baobiao.tx_grid.Rows.Count & "/" & baobiao.tx_grid.Rows(0).Cells("tx_title").Value, [Is].EqualTo("1/又一个"))
     End Sub
 
     <Test>
