@@ -41,12 +41,12 @@ Public Class Dluser
             k = Val(LoginForm1.imagess)
             main.PB1.Image = ImageList1.Images(ListView1.FocusedItem.Index)
         End If
-        If LoginForm1.username = "" Then
+        If TBusername.Text = "" Then
             main.namebox.Text = "小富婆软件"
         Else
             main.namebox.Text = TBusername.Text
         End If
-        If LoginForm1.zhufu = "" Then
+        If TBzhufu.Text = "" Then
             main.xinqing1.Text = "聚沙成塔 积少成多"
         Else
             main.xinqing1.Text = TBzhufu.Text

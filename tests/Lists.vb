@@ -130,16 +130,12 @@ Public Class Lists
 
     <Test>
     Public Sub TheProfileKeepsNicknameMottoAndAvatar()
-        Dim name As String = NewName()
-        Register(name)
-        Rows("update admin set username=N'旧名' where adminname=@p0", name)
-        SignIn(name, "pass1")
+        Dim name As String = NewUser()
         Dim main As main = Forms.main
-        WaitFor(Function() Not main.Timer1.Enabled)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.PB1, {EventArgs.Empty})
         Dim profile As Dluser = Forms.Dluser
         WaitFor(Function() profile.Visible)
-        Assert.That(profile.TBadminname.Text & "/" & profile.TBusername.Text, [Is].EqualTo(name & "/旧名"))
+        Assert.That(profile.TBadminname.Text & "/" & profile.TBusername.Text, [Is].EqualTo(name & "/小富婆软件"))
         profile.TBusername.Text = "新名"
         profile.TBzhufu.Text = "开心"
         profile.ListView1.FocusedItem = profile.ListView1.Items(5)
@@ -147,7 +143,15 @@ Public Class Lists
         Click(profile.OK_Button)
         Dim account As DataRow = Rows("select * from admin where adminname=@p0", name).Rows(0)
         Assert.That(account("username") & "/" & account("zhufu") & "/" & account("images"), [Is].EqualTo("新名/开心/5"))
-        Assert.That(main.namebox.Text & "/" & main.xinqing1.Text, [Is].EqualTo("新名/聚沙成塔 积少成多"))
+        Assert.That(main.namebox.Text & "/" & main.xinqing1.Text, [Is].EqualTo("新名/开心"))
         Assert.That(profile.IsDisposed)
+        ' 基本资料 starts from main's header, so a new e-mail alone keeps the nickname and motto.
+        Click(main.Button5)
+        Dim edit As edit = Forms.edit
+        WaitFor(Function() edit.Visible)
+        edit.tx_email.Text = "new@mail.cn"
+        Click(edit.ziliao_ok)
+        account = Rows("select * from admin where adminname=@p0", name).Rows(0)
+        Assert.That(account("username") & "/" & account("zhufu") & "/" & account("email"), [Is].EqualTo("新名/开心/new@mail.cn"))
     End Sub
 End Class

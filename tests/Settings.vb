@@ -22,6 +22,7 @@ Public Class Settings
         Click(edit.ziliao_ok)
         Dim account As DataRow = Rows("select * from admin where adminname=@p0", name).Rows(0)
         Assert.That(account("username") & "/" & account("zhufu") & "/" & account("email") & "/" & account("images"), [Is].EqualTo("阿花/省钱/new@mail.cn/7"))
+        Assert.That(Forms.main.namebox.Text & "/" & Forms.main.xinqing1.Text, [Is].EqualTo("阿花/省钱"))
     End Sub
 
     <Test>
