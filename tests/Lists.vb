@@ -146,9 +146,7 @@ Public Class Lists
         Assert.That(main.namebox.Text & "/" & main.xinqing1.Text, [Is].EqualTo("新名/开心"))
         Assert.That(profile.IsDisposed)
         ' 基本资料 starts from main's header, so a new e-mail alone keeps the nickname and motto.
-        Click(main.Button5)
-        Dim edit As edit = Forms.edit
-        WaitFor(Function() edit.Visible)
+        Dim edit As edit = OpenSettings()
         edit.tx_email.Text = "new@mail.cn"
         Click(edit.ziliao_ok)
         account = Rows("select * from admin where adminname=@p0", name).Rows(0)

@@ -1,13 +1,6 @@
 Public Class Settings
     Inherits Ui
 
-    Private Shared Function OpenSettings() As edit
-        Click(Forms.main.Button5)
-        Dim edit As edit = Forms.edit
-        WaitFor(Function() edit.Visible)
-        Return edit
-    End Function
-
     <Test>
     Public Sub TheProfileIsSavedWithTheEmail()
         Dim name As String = NewUser()

@@ -166,6 +166,16 @@ Public MustInherit Class Ui
     End Function
 
     ''' <summary>
+    ''' Opens 软件设置 from main.
+    ''' </summary>
+    Protected Shared Function OpenSettings() As edit
+        Click(Forms.main.Button5)
+        Dim edit As edit = Forms.edit
+        WaitFor(Function() edit.Visible)
+        Return edit
+    End Function
+
+    ''' <summary>
     ''' Reads the database that the program writes, through its own connection string.
     ''' </summary>
     Protected Shared Function Rows(ByVal sql As String, ByVal ParamArray values As Object()) As DataTable
