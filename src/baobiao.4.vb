@@ -102,9 +102,7 @@ Partial Public Class baobiao
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@tx_nameid", LoginForm1.UsernameTextBox.Text)
             cmd.Parameters.AddWithValue("@tx_title", Trim(tx_title.Text))
-            ' CStr follows the current culture's date format, while the start and end dates are
-            ' stored as yyyy-MM-dd text.
-            cmd.Parameters.AddWithValue("@tx_date", CStr(tijiaodate))
+            cmd.Parameters.AddWithValue("@tx_date", Format(tijiaodate, "yyyy-MM-dd"))
             cmd.Parameters.AddWithValue("@tx_ce", tx_ce.Text)
             cmd.Parameters.AddWithValue("@tx_tjdate", Format(tx_dt.Value.Date, "yyyy-MM-dd"))
             cmd.Parameters.AddWithValue("@tx_enddate", Format(tx_enddate.Value.Date, "yyyy-MM-dd"))

@@ -215,7 +215,7 @@ Handles biaozhi.MouseDoubleClick
         Dim cmd As New SqlClient.SqlCommand
         sqlConnection1.Open()
         Dim oleAdapter As SqlDataAdapter
-        Dim sql As String = "select top 4 id,tx_title from [tixing] where tx_nameid=@nameid or tx_nameid='admin' and tx_tjdate<=@today  and tx_enddate>=@today"
+        Dim sql As String = "select top 4 id,tx_title from [tixing] where (tx_nameid=@nameid or tx_nameid='admin') and tx_tjdate<=@today  and tx_enddate>=@today"
         oleAdapter = New SqlDataAdapter(sql, sqlConnection1)
         oleAdapter.SelectCommand.Parameters.AddWithValue("@nameid", LoginForm1.UsernameTextBox.Text)
         oleAdapter.SelectCommand.Parameters.AddWithValue("@today", Format(My.Computer.Clock.LocalTime, "yyyy-MM-dd"))
@@ -295,8 +295,7 @@ Handles biaozhi.MouseDoubleClick
             .CommandType = CommandType.Text
             .CommandText = "select * from [riji] where nameid=@nameid and daterj=@daterj"
             .Parameters.AddWithValue("@nameid", LoginForm1.UsernameTextBox.Text)
-            ' CStr formats the date with the current culture.
-            .Parameters.AddWithValue("@daterj", CStr(dtpk2.Value.Date))
+            .Parameters.AddWithValue("@daterj", Format(dtpk2.Value.Date, "yyyy-MM-dd"))
         End With
         mysqlCommand.Connection = mysqlconnect
         mysqlconnect.Open()
@@ -359,7 +358,7 @@ Handles biaozhi.MouseDoubleClick
                 .CommandType = CommandType.Text
                 .CommandText = "select * from [riji] where nameid=@nameid and daterj=@daterj"
                 .Parameters.AddWithValue("@nameid", LoginForm1.UsernameTextBox.Text)
-                .Parameters.AddWithValue("@daterj", CStr(dtpk2.Value.Date))
+                .Parameters.AddWithValue("@daterj", Format(dtpk2.Value.Date, "yyyy-MM-dd"))
             End With
             mysqlCommand.Connection = sqlConnection1
             sqlConnection1.Open()

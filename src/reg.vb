@@ -65,7 +65,7 @@ Public Class reg
                 Else
                     mycommand.CommandText = "INSERT admin (adminname,adminpwd,addate,email) VALUES (@username,@adminpwd,@addate,@email)"
                     mycommand.Parameters.AddWithValue("@adminpwd", result)
-                    mycommand.Parameters.AddWithValue("@addate", CStr(My.Computer.Clock.LocalTime))
+                    mycommand.Parameters.AddWithValue("@addate", Format(My.Computer.Clock.LocalTime, "yyyy-MM-dd HH:mm:ss"))
                     mycommand.Parameters.AddWithValue("@email", Trim(email.Text))
                     mycommand.Connection = myconnection
                     myconnection.Close()

@@ -54,8 +54,8 @@ Public Class szlist
         Dim sda As New SqlDataAdapter(strSql, sqlConnection1)
         ' Entries are limited to the user name typed at login.
         sda.SelectCommand.Parameters.AddWithValue("@nameid", LoginForm1.UsernameTextBox.Text)
-        sda.SelectCommand.Parameters.AddWithValue("@date1", CStr(Dt1.Value.Date))
-        sda.SelectCommand.Parameters.AddWithValue("@date2", CStr(Dt2.Value.Date))
+        sda.SelectCommand.Parameters.AddWithValue("@date1", Format(Dt1.Value.Date, "yyyy-MM-dd"))
+        sda.SelectCommand.Parameters.AddWithValue("@date2", Format(Dt2.Value.Date, "yyyy-MM-dd"))
         Dim ds As New DataSet
         sda.Fill(ds, "biao")
         szDGV.DataSource = ds.Tables("biao")

@@ -13,6 +13,8 @@ Public Class Lists
         Assert.That(Items(xiangmu.ListBox1), Does.Contain("餐费").And.Not.Contain("工资"))
         xiangmu.RadioButton2.Checked = True
         Assert.That(Items(xiangmu.ListBox1), Does.Contain("工资").And.Not.Contain("餐费"))
+        xiangmu.Textlist.Text = New String("稿"c, 51)
+        Assert.Throws(Of SqlClient.SqlException)(Sub() Click(xiangmu.Button1))
         xiangmu.Textlist.Text = "稿费"
         Assert.That(Answer(Sub() Click(xiangmu.Button1)), [Is].EqualTo("添加成功！"))
         Assert.That(Items(xiangmu.ListBox1), Does.Contain("稿费"))
@@ -40,6 +42,7 @@ Public Class Lists
         Entry(name, Today, 100, 0)
         Entry(name, Today.AddDays(-30), 0, 30)
         Entry(name, Today.AddDays(-31), 7, 0)
+        DayFirstDates()
         Dim szlist As szlist = EntryList()
         Assert.That(szlist.szDGV.Rows.Count, [Is].EqualTo(2))
         Assert.That(szlist.Label1.Text & szlist.Label2.Text & szlist.Label3.Text, [Is].EqualTo("当月收入： 100当月支出： 30当月余额： 70"))

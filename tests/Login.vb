@@ -27,8 +27,10 @@ Public Class Login
     <Test>
     Public Sub RegisterAddsTheAccountWithItsCategoriesAndReturnsToTheLoginForm()
         Dim name As String = NewName()
+        DayFirstDates()
         Assert.That(Register(name, email:=" x@y.cn "), [Is].Empty)
-        Assert.That(Rows("select * from admin where adminname=@p0", name).Rows(0)("email"), [Is].EqualTo("x@y.cn"))
+        Dim account As DataRow = Rows("select * from admin where adminname=@p0", name).Rows(0)
+        Assert.That(account("email") & "/" & CDate(account("addate")).Date, [Is].EqualTo("x@y.cn/" & Today))
         Assert.That(Rows("select * from xiangmu where username=@p0 and shouzhi=1", name).Rows.Count, [Is].EqualTo(8))
         Assert.That(Rows("select * from xiangmu where username=@p0 and shouzhi=0", name).Rows.Count, [Is].EqualTo(14))
         Assert.That(Forms.LoginForm1.Visible And Not Forms.reg.Visible)

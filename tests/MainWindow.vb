@@ -9,13 +9,15 @@ Public Class MainWindow
         Register(name)
         Rows("update admin set username=N'小王', zhufu=N'加油', images=3 where adminname=@p0", name)
         Rows("INSERT tixing (tx_nameid,tx_title,tx_ce,tx_tjdate,tx_enddate) VALUES (@p0,N'交房租',N'五号前',@p1,@p1)", name, Today)
+        Rows("INSERT tixing (tx_nameid,tx_title,tx_ce,tx_tjdate,tx_enddate) VALUES (@p0,N'已过',N'',@p1,@p1)", name, Today.AddDays(-3))
+        Rows("INSERT tixing (tx_nameid,tx_title,tx_ce,tx_tjdate,tx_enddate) VALUES (@p0,N'未到',N'',@p1,@p1)", name, Today.AddDays(3))
         SignIn(name, "pass1")
         Dim main As main = Forms.main
         WaitFor(Function() Not main.Timer1.Enabled)
         Assert.That(main.namebox.Text & "/" & main.xinqing1.Text, [Is].EqualTo("小王/加油"))
         Assert.That(main.PB1.Image, [Is].Not.Null)
         Assert.That(main.ImageList1.Images.Count, [Is].EqualTo(60))
-        Assert.That(main.tx_grid.Rows(0).Cells("tx_title").Value, [Is].EqualTo("交房租"))
+        Assert.That(main.tx_grid.Rows.Count & "/" & main.tx_grid.Rows(0).Cells("tx_title").Value, [Is].EqualTo("1/交房租"))
         Dim shown As String = ""
         Modal(Sub() CellClick(main.tx_grid, 1, 0),
               Sub(dialog)
@@ -66,7 +68,9 @@ Public Class MainWindow
     Public Sub TheDiaryIsSavedThenChangedLoadedByDateAndCleared()
         Dim name As String = NewUser()
         Dim main As main = Forms.main
-        main.dtpk2.Value = Today.AddDays(-1)
+        DayFirstDates()
+        Dim day As New Date(Today.Year, 1, 2)
+        main.dtpk2.Value = day
         main.TextBox3.Text = "周一"
         main.rtb.Text = New String("记"c, 5000)
         main.RadioButton3.Checked = True
@@ -80,8 +84,8 @@ Public Class MainWindow
         Assert.That(diary.Rows(0)("title") & "/" & diary.Rows(0)("neirong") & "/" & diary.Rows(0)("flat"), [Is].EqualTo("周一/改过/0"))
         Click(main.Button4)
         Assert.That(main.TextBox3.Text & main.rtb.Text, [Is].Empty)
-        main.dtpk2.Value = Today
-        main.dtpk2.Value = Today.AddDays(-1)
+        main.dtpk2.Value = day.AddDays(1)
+        main.dtpk2.Value = day
         Assert.That(main.TextBox3.Text & "/" & main.rtb.Text, [Is].EqualTo("周一/改过"))
     End Sub
 

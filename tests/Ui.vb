@@ -16,6 +16,7 @@ Public MustInherit Class Ui
 
     Private unanswered As String
     Private watchdog As Timer
+    Private culture As Globalization.CultureInfo
 
     ''' <summary>
     ''' A modal form that nothing answers within 15 seconds would hold the test forever: it is
@@ -25,6 +26,7 @@ Public MustInherit Class Ui
     Public Sub WatchModalForms()
         Dim seen As New Dictionary(Of Form, Date)
         unanswered = Nothing
+        culture = Threading.Thread.CurrentThread.CurrentCulture
         watchdog = New Timer With {.Interval = 1000}
         AddHandler watchdog.Tick, Sub()
                                       For Each form As Form In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
@@ -42,6 +44,7 @@ Public MustInherit Class Ui
     Public Sub FailOnUnansweredModalForms()
         watchdog.Dispose()
         CloseAllForms()
+        Threading.Thread.CurrentThread.CurrentCulture = culture
         If unanswered IsNot Nothing Then Assert.Fail("Nothing answered the modal form " & unanswered)
     End Sub
 
@@ -52,6 +55,14 @@ Public MustInherit Class Ui
         For Each form As PropertyInfo In Forms.GetType().GetProperties()
             form.SetValue(Forms, Nothing)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' The rest of the test runs under a culture that writes a date's day first (02/01/2026), as
+    ''' the program may be run; the test's end restores its own.
+    ''' </summary>
+    Protected Shared Sub DayFirstDates()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
     End Sub
 
     Protected Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
