@@ -35,6 +35,7 @@ Public Class rijishow
             riji2.Text = dr.Item("neirong").ToString
             riji1.Text = Trim(dr.Item("title").ToString)
         End If
+        conned.Close()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

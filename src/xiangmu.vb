@@ -95,8 +95,11 @@ Public Class xiangmu
         cmd.Parameters.AddWithValue("@xiangmu", Textlist.Text)
         cmd.Connection = sqlConnection1
         sqlConnection1.Open()
-        cmd.ExecuteNonQuery()
-        sqlConnection1.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            sqlConnection1.Close()
+        End Try
         MsgBox("添加成功！")
         listbw()
 
