@@ -225,11 +225,8 @@ Partial Public Class baobiao
         Dim ds As DataSet
         Dim sda As SqlClient.SqlDataAdapter
         Dim sql As String
-        ' These are Integer while the monthly sums are Double. Each month is rounded to a whole
-        ' number as it is added, using round-half-to-even: 12.4 and 7.5 add 12 and 8, giving 20
-        ' rather than 19.9. The monthly labels keep their decimals.
-        Dim zithsum As Integer = 0
-        Dim zishsum As Integer = 0
+        Dim zithsum As Double = 0
+        Dim zishsum As Double = 0
         Dim aa As Integer = 1
         Do
             Dim cmd As New SqlClient.SqlCommand
@@ -335,8 +332,6 @@ Partial Public Class baobiao
             aa = aa + 1
         Loop Until aa > 12
 
-        ' The year summary uses the rounded Integer totals, so it can differ from the sum of the
-        ' twelve monthly labels.
         jinsum.Text = Str(tongdata.Value.Year) + "年总统计：   " + "收入总金额：" + Str(zishsum) + "元    " + "支出总金额：" + Str(zithsum) + "元    " + "总结余：" + Str(zishsum - zithsum) + "元"
 
     End Sub
@@ -348,8 +343,8 @@ Partial Public Class baobiao
         Dim ds As DataSet
         Dim sda As SqlClient.SqlDataAdapter
         Dim sql As String
-        Dim zithsum As Integer = 0
-        Dim zishsum As Integer = 0
+        Dim zithsum As Double = 0
+        Dim zishsum As Double = 0
         Dim aa As Integer = 1
         Do
             Dim cmd As New SqlClient.SqlCommand

@@ -48,7 +48,7 @@ Public Class Reports
         SignIn(name, "pass1")
         Dim baobiao As baobiao = OpenReports()
         Assert.That(baobiao.s1.Text & baobiao.z1.Text & baobiao.j1.Text & baobiao.z2.Text & baobiao.j2.Text, [Is].EqualTo(" 12.4 7.5 4.9 1-1"))
-        Assert.That(baobiao.jinsum.Text, [Is].EqualTo(" " & year & "年总统计：   收入总金额： 12元    支出总金额： 9元    总结余： 3元"))
+        Assert.That(baobiao.jinsum.Text, [Is].EqualTo(" " & year & "年总统计：   收入总金额： 12.4元    支出总金额： 8.5元    总结余： 3.9元"))
         Assert.That(baobiao.sr3.Text & baobiao.zc3.Text & baobiao.jy3.Text & baobiao.sr4.Text, [Is].EqualTo(" 200 0 200 0"))
         Assert.That(baobiao.qtongji.Text, [Is].EqualTo(" " & (year - 1) & "年总统计：   收入总金额： 200元    支出总金额： 0元    总结余： 200元"))
     End Sub
@@ -115,6 +115,7 @@ Public Class Reports
     Public Sub RemindersAreSavedListedWhileCurrentAndDeleted()
         Dim name As String = NewUser()
         Dim baobiao As baobiao = OpenReports()
+        DayFirstDates()
         Assert.That(Answer(Sub() Click(baobiao.Button4)), [Is].EqualTo("请输入提醒标题或提醒内容"))
         For Each reminder As Object() In {New Object() {"当前", -1, 1}, New Object() {"过期", -10, -5}, New Object() {"未到", 2, 5}}
             baobiao.tx_title.Text = reminder(0)
@@ -123,6 +124,7 @@ Public Class Reports
             baobiao.tx_enddate.Value = Today.AddDays(reminder(2))
             Assert.That(Answer(Sub() Click(baobiao.Button4)), [Is].EqualTo("提醒保存成功！"))
         Next
+        Assert.That(Rows("select * from tixing where tx_nameid=@p0 and tx_date=@p1", name, Today.AddDays(-1)).Rows.Count, [Is].EqualTo(1))
         Assert.That(Rows("select * from tixing where tx_nameid=@p0", name).Rows.Count, [Is].EqualTo(3))
         Click(baobiao.Button5)
         Assert.That(baobiao.tx_grid.Rows.Count & "/" & baobiao.tx_grid.Rows(0).Cells("tx_title").Value, [Is].EqualTo("1/当前"))
