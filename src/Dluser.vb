@@ -29,8 +29,11 @@ Public Class Dluser
             c.Parameters.AddWithValue("@adminname", LoginForm1.UsernameTextBox.Text)
             c.Connection = conn
             conn.Open()
-            dr = c.ExecuteReader()
-            conn.Close()
+            Try
+                dr = c.ExecuteReader()
+            Finally
+                conn.Close()
+            End Try
         Else
             MsgBox("网络错误！")
             Return ' 结束该过程

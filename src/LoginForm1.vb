@@ -60,6 +60,7 @@ Public Class LoginForm1
                 main.Show()
                 Me.Hide()
                 PasswordTextBox.Text = ""
+                nconn.Close()
             Else
 
                 nconn.Close()

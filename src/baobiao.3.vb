@@ -244,7 +244,12 @@ Partial Public Class baobiao
             sda = New SqlClient.SqlDataAdapter(sql, sqlConnection1)
             sda.SelectCommand.Parameters.AddWithValue("@nameid", LoginForm1.UsernameTextBox.Text)
             ds = New DataSet
-            sda.Fill(ds, "biao")
+            Try
+                sda.Fill(ds, "biao")
+            Catch
+                sqlConnection1.Close()
+                Throw
+            End Try
 
             Dim rows As Integer
             For rows = 0 To ds.Tables(0).Rows.Count - 1
@@ -359,7 +364,12 @@ Partial Public Class baobiao
             sda = New SqlClient.SqlDataAdapter(sql, sqlConnection1)
             sda.SelectCommand.Parameters.AddWithValue("@nameid", LoginForm1.UsernameTextBox.Text)
             ds = New DataSet
-            sda.Fill(ds, "biao")
+            Try
+                sda.Fill(ds, "biao")
+            Catch
+                sqlConnection1.Close()
+                Throw
+            End Try
 
             Dim rows As Integer
             For rows = 0 To ds.Tables(0).Rows.Count - 1

@@ -108,8 +108,11 @@ Partial Public Class baobiao
             cmd.Parameters.AddWithValue("@tx_enddate", Format(tx_enddate.Value.Date, "yyyy-MM-dd"))
             cmd.Connection = sqlConnection1
             sqlConnection1.Open()
-            cmd.ExecuteNonQuery()
-            sqlConnection1.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                sqlConnection1.Close()
+            End Try
             MsgBox("提醒保存成功！")
         Else
             MsgBox("请输入提醒标题或提醒内容")

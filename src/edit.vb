@@ -254,8 +254,11 @@ Public Class edit
             cmd.Parameters.AddWithValue("@memo", memo_sr)
             cmd.Connection = sqlConnection1
             sqlConnection1.Open()
-            cmd.ExecuteNonQuery()
-            sqlConnection1.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                sqlConnection1.Close()
+            End Try
             MsgBox("添加成功！", , "小富婆家庭理财软件")
             TextBox4.Text = "0.00"
             TextBox5.Text = ""
@@ -272,8 +275,11 @@ Public Class edit
                 cmd.Parameters.AddWithValue("@memo", memo_sr)
                 cmd.Connection = sqlConnection1
                 sqlConnection1.Open()
-                cmd.ExecuteNonQuery()
-                sqlConnection1.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    sqlConnection1.Close()
+                End Try
                 MsgBox("添加成功！")
                 TextBox4.Text = "0.00"
                 TextBox5.Text = ""

@@ -108,8 +108,11 @@ Handles biaozhi.MouseDoubleClick
                     .Parameters.AddWithValue("@memo", username1)
                     .Connection = sqlConnection1
                     sqlConnection1.Open()
-                    .ExecuteNonQuery()
-                    sqlConnection1.Close()
+                    Try
+                        .ExecuteNonQuery()
+                    Finally
+                        sqlConnection1.Close()
+                    End Try
                     MsgBox("添加成功！", , "小富婆家庭理财软件")
                     TextBox1.Text = "0.00"
                     TextBox2.Text = ""
@@ -128,8 +131,11 @@ Handles biaozhi.MouseDoubleClick
                     .Parameters.AddWithValue("@memo", username1)
                     .Connection = sqlConnection1
                     sqlConnection1.Open()
-                    .ExecuteNonQuery()
-                    sqlConnection1.Close()
+                    Try
+                        .ExecuteNonQuery()
+                    Finally
+                        sqlConnection1.Close()
+                    End Try
                     MsgBox("添加成功！")
 
                     TextBox1.Text = "0.00"
@@ -383,8 +389,11 @@ Handles biaozhi.MouseDoubleClick
 
                     .Connection = sqlConnection1
                     sqlConnection1.Open()
-                    .ExecuteNonQuery()
-                    sqlConnection1.Close()
+                    Try
+                        .ExecuteNonQuery()
+                    Finally
+                        sqlConnection1.Close()
+                    End Try
                     MsgBox("修改日记成功！", , "小富婆家庭理财软件")
                 End With
             Else
@@ -408,8 +417,11 @@ Handles biaozhi.MouseDoubleClick
                     .Parameters.AddWithValue("@neirong", rtb.Text)
                     .Connection = sqlConnection1
                     sqlConnection1.Open()
-                    .ExecuteNonQuery()
-                    sqlConnection1.Close()
+                    Try
+                        .ExecuteNonQuery()
+                    Finally
+                        sqlConnection1.Close()
+                    End Try
                     MsgBox("保存日记成功！", , "小富婆家庭理财软件")
                 End With
             End If

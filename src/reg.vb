@@ -263,14 +263,17 @@ Public Class reg
             mycommand.Connection = myconnection
             myconnection.Open()
             Dim myreader As SqlClient.SqlDataReader
-            myreader = mycommand.ExecuteReader()
-            If myreader.Read Then
-                MsgBox("用户名已经注册，请更换用户名。", MsgBoxStyle.OkOnly, "小富婆家庭理财软件")
-            Else
+            Try
+                myreader = mycommand.ExecuteReader()
+                If myreader.Read Then
+                    MsgBox("用户名已经注册，请更换用户名。", MsgBoxStyle.OkOnly, "小富婆家庭理财软件")
+                Else
 
-                MsgBox("用户名可以注册。", MsgBoxStyle.OkOnly, "小富婆家庭理财软件")
-            End If
-            myconnection.Close()
+                    MsgBox("用户名可以注册。", MsgBoxStyle.OkOnly, "小富婆家庭理财软件")
+                End If
+            Finally
+                myconnection.Close()
+            End Try
         End If
 
     End Sub

@@ -23,5 +23,6 @@ Public Class tx_show
             tx_ce.Text = Trim(s_rd("tx_ce").ToString())
 
         End If
+        s_cnn.Close()
     End Sub
 End Class

@@ -25,8 +25,11 @@ Public Class xiangmu
 
         Ds = New DataSet()
 
-        da.Fill(Ds, "biao")
-        sqlConnection1.Close()
+        Try
+            da.Fill(Ds, "biao")
+        Finally
+            sqlConnection1.Close()
+        End Try
         ListBox1.DataSource = Ds.Tables("biao")
         ListBox1.DisplayMember = "xiangmu"
     End Sub
@@ -43,8 +46,11 @@ Public Class xiangmu
 
         Ds = New DataSet()
 
-        da.Fill(Ds, "biao")
-        sqlConnection1.Close()
+        Try
+            da.Fill(Ds, "biao")
+        Finally
+            sqlConnection1.Close()
+        End Try
         ListBox1.DataSource = Ds.Tables("biao")
         ListBox1.DisplayMember = "xiangmu"
     End Sub
@@ -70,8 +76,11 @@ Public Class xiangmu
 
         Ds = New DataSet()
 
-        da.Fill(Ds, "biao")
-        sqlConnection1.Close()
+        Try
+            da.Fill(Ds, "biao")
+        Finally
+            sqlConnection1.Close()
+        End Try
         ListBox1.DataSource = Ds.Tables("biao")
         ListBox1.DisplayMember = "xiangmu"
     End Sub
