@@ -66,8 +66,8 @@ Partial Class main
         Me.xinqing1 = New System.Windows.Forms.Label()
         Me.biaozhi = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.广告歌ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.广告歌ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.退出小富婆ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.添加收支ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.项目设置ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.报表统计ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.系统设置ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -557,21 +557,21 @@ Partial Class main
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.广告歌ToolStripMenuItem, Me.广告歌ToolStripMenuItem1, Me.项目设置ToolStripMenuItem, Me.报表统计ToolStripMenuItem, Me.系统设置ToolStripMenuItem, Me.小富婆理财ToolStripMenuItem, Me.主界面ToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.退出小富婆ToolStripMenuItem, Me.添加收支ToolStripMenuItem, Me.项目设置ToolStripMenuItem, Me.报表统计ToolStripMenuItem, Me.系统设置ToolStripMenuItem, Me.小富婆理财ToolStripMenuItem, Me.主界面ToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(155, 158)
         '
-        '广告歌ToolStripMenuItem
+        '退出小富婆ToolStripMenuItem
         '
-        Me.广告歌ToolStripMenuItem.Name = "广告歌ToolStripMenuItem"
-        Me.广告歌ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.广告歌ToolStripMenuItem.Text = "退出小富婆"
+        Me.退出小富婆ToolStripMenuItem.Name = "退出小富婆ToolStripMenuItem"
+        Me.退出小富婆ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.退出小富婆ToolStripMenuItem.Text = "退出小富婆"
         '
-        '广告歌ToolStripMenuItem1
+        '添加收支ToolStripMenuItem
         '
-        Me.广告歌ToolStripMenuItem1.Name = "广告歌ToolStripMenuItem1"
-        Me.广告歌ToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
-        Me.广告歌ToolStripMenuItem1.Text = "添加收支"
+        Me.添加收支ToolStripMenuItem.Name = "添加收支ToolStripMenuItem"
+        Me.添加收支ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.添加收支ToolStripMenuItem.Text = "添加收支"
         '
         '项目设置ToolStripMenuItem
         '
@@ -804,8 +804,8 @@ Partial Class main
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents WebBrowser3 As System.Windows.Forms.WebBrowser
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents 广告歌ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 广告歌ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 退出小富婆ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 添加收支ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 项目设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 报表统计ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 系统设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -447,11 +447,11 @@ Handles biaozhi.MouseDoubleClick
 
     End Sub
 
-    Private Sub 广告歌ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 广告歌ToolStripMenuItem1.Click
+    Private Sub 添加收支ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 添加收支ToolStripMenuItem.Click
         szlist.Show()
     End Sub
 
-    Private Sub 广告歌ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 广告歌ToolStripMenuItem.Click
+    Private Sub 退出小富婆ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出小富婆ToolStripMenuItem.Click
         ' Me.Close raises FormClosing, which also closes LoginForm1.
         Me.Close()
         LoginForm1.Close()

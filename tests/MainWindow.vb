@@ -116,13 +116,13 @@ Public Class MainWindow
             restore()
             WaitFor(Function() main.Visible And main.WindowState = FormWindowState.Normal)
         Next
-        main.广告歌ToolStripMenuItem1.PerformClick()
+        main.添加收支ToolStripMenuItem.PerformClick()
         main.项目设置ToolStripMenuItem.PerformClick()
         main.报表统计ToolStripMenuItem.PerformClick()
         main.系统设置ToolStripMenuItem.PerformClick()
         Assert.That(Forms.szlist.Visible And Forms.xiangmu.Visible And Forms.baobiao.Visible And Forms.edit.Visible)
         Dim login As LoginForm1 = Forms.LoginForm1
-        main.广告歌ToolStripMenuItem.PerformClick()
+        main.退出小富婆ToolStripMenuItem.PerformClick()
         Assert.That(main.IsDisposed And login.IsDisposed And Not main.biaozhi.Visible)
     End Sub
 
