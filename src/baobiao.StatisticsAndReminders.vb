@@ -32,7 +32,7 @@ Partial Public Class baobiao
 
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tjxiangmu.SelectedIndexChanged
+    Private Sub tjxiangmu_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tjxiangmu.SelectedIndexChanged
 
     End Sub
 

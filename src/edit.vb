@@ -164,7 +164,7 @@ Public Class edit
         PB1.Image = Me.ImageList1.Images.Item(Me.ListView1.FocusedItem.Index)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ziliao_ok.Click
+    Private Sub ziliao_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ziliao_ok.Click
         Dim iselrario As Integer
         If My.Computer.Network.IsAvailable() Then
             Dim sqlConnection1 As New SqlClient.SqlConnection(LoginForm1.yitenconn)
@@ -211,7 +211,7 @@ Public Class edit
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ziliao_colse.Click
+    Private Sub ziliao_colse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ziliao_colse.Click
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub

@@ -65,7 +65,7 @@ Public Class main
     ''' <summary>
     ''' A single click only shows the form. If it was minimized, it stays minimized.
     ''' </summary>
-    Private Sub NotifyIcon1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles biaozhi.Click
+    Private Sub biaozhi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles biaozhi.Click
         Me.Show()
     End Sub
 
@@ -73,7 +73,7 @@ Public Class main
     ''' Restores the normal window state as well, because main_Resize hides the form when it is
     ''' minimized.
     ''' </summary>
-    Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
+    Private Sub biaozhi_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
 Handles biaozhi.MouseDoubleClick
 
         Me.Show()
@@ -498,7 +498,7 @@ Handles biaozhi.MouseDoubleClick
 
     End Sub
 
-    Private Sub TabPage1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tab.Click
+    Private Sub tab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tab.Click
 
     End Sub
 

@@ -5,7 +5,7 @@ Public Class szlist
     Dim sqlConnection1 As New SqlConnection(LoginForm1.yitenconn)
     Dim cmd As New SqlCommand
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addBu.Click
+    Private Sub addBu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addBu.Click
         '添加收支
         Dialog1.ShowDialog()
     End Sub
