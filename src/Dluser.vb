@@ -10,7 +10,6 @@ Public Class Dluser
         ' unchanged.
         If My.Computer.Network.IsAvailable = True Then
             Dim conn As New SqlClient.SqlConnection(LoginForm1.yitenconn)
-            Dim lvi As New ListView
             Dim c As New SqlClient.SqlCommand
             Dim dr As SqlClient.SqlDataReader
             c.CommandType = CommandType.Text
@@ -39,9 +38,7 @@ Public Class Dluser
             Return ' 结束该过程
         End If
 
-        Dim k As Integer
         If ListView1.SelectedItems.Count <> 0 Then
-            k = Val(LoginForm1.imagess)
             main.PB1.Image = ImageList1.Images(ListView1.FocusedItem.Index)
         End If
         If TBusername.Text = "" Then

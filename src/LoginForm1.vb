@@ -73,8 +73,6 @@ Public Class LoginForm1
                     MsgBox("密码错误!", , "小富婆家庭理财软件")
                 Else
 
-                    Dim comparsion As String
-                    comparsion = "Comparison Successful."
                     Dim nconn2 As New SqlClient.SqlConnection(yitenconn)
                     Dim ncmd2 As New SqlClient.SqlCommand
                     ncmd2.CommandType = CommandType.Text

@@ -10,7 +10,6 @@ Partial Public Class baobiao
     ''' box means that filter is off.
     ''' </summary>
     Public Sub showcl()
-        Dim cmd As New SqlClient.SqlCommand
         Dim sql As String
         Dim sda As SqlClient.SqlDataAdapter
         Dim ds As DataSet
@@ -18,8 +17,6 @@ Partial Public Class baobiao
         Dim readsum1 As Double
         Dim readsum2 As Double
 
-        Dim ssum1 As Double                  '所有支出
-        Dim ssum2 As Double                  '所有收入
 
         Dim rows As Integer
 
@@ -78,7 +75,6 @@ Partial Public Class baobiao
         ' the previous total showing.
         If ComboBox1.Text = "支出" Then
             For rows = 0 To ds.Tables(0).Rows.Count - 1
-                Dim it As New ListViewItem
                 ' Val reads the leading number of the cell text and yields 0 when there is none.
                 readsum1 = Val(ds.Tables(0).Rows(rows).Item("zhichu")) + readsum1
             Next
@@ -89,7 +85,6 @@ Partial Public Class baobiao
 
         If ComboBox1.Text = "收入" Then
             For rows = 0 To ds.Tables(0).Rows.Count - 1
-                Dim it As New ListViewItem
                 readsum2 = Val(ds.Tables(0).Rows(rows).Item("shouru")) + readsum2
             Next
             sum.Text = ""
@@ -99,11 +94,9 @@ Partial Public Class baobiao
         If ComboBox1.Text = "请选择" Then
 
             For rows = 0 To ds.Tables(0).Rows.Count - 1
-                Dim it As New ListViewItem
                 readsum2 = Val(ds.Tables(0).Rows(rows).Item("shouru")) + readsum2
             Next
             For rows = 0 To ds.Tables(0).Rows.Count - 1
-                Dim it As New ListViewItem
                 readsum1 = Val(ds.Tables(0).Rows(rows).Item("zhichu")) + readsum1
             Next
             ' With no type filter the label shows the balance, income minus expense. For example,
@@ -119,7 +112,6 @@ Partial Public Class baobiao
     ''' </summary>
     Public Sub allshow()
 
-        Dim cmd As New SqlClient.SqlCommand
         Dim sql As String
         Dim sda As SqlClient.SqlDataAdapter
         Dim ds As DataSet
@@ -188,7 +180,6 @@ Partial Public Class baobiao
         tjxiangmu.Items.Add("请选择")
         Dim oda As OleDbDataAdapter                                                    '定义适配器
         Dim odc As OleDbConnection                                                     ' 定义链接数据库变量
-        Dim ds As New DataSet                                                          ' 定义数据集
 
         Dim jet As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=db/123.mdb;" & _
                  "User ID=admin;Password=;Jet OLEDB:Database Password=<db-password>"
@@ -229,7 +220,6 @@ Partial Public Class baobiao
         Dim zishsum As Double = 0
         Dim aa As Integer = 1
         Do
-            Dim cmd As New SqlClient.SqlCommand
             Dim sum5 As Double = 0
             Dim sum6 As Double = 0
             sqlConnection1.Open()
@@ -253,14 +243,12 @@ Partial Public Class baobiao
 
             Dim rows As Integer
             For rows = 0 To ds.Tables(0).Rows.Count - 1
-                Dim it As New ListViewItem
                 sum5 = Val(ds.Tables(0).Rows(rows).Item("zhichu")) + sum5
             Next
             ' Expense is summed before income. Both loops walk the same rows of this month.
             zithsum = sum5 + zithsum
 
             For rows = 0 To ds.Tables(0).Rows.Count - 1
-                Dim it As New ListViewItem
                 sum6 = Val(ds.Tables(0).Rows(rows).Item("shouru")) + sum6
             Next
             zishsum = sum6 + zishsum
@@ -352,7 +340,6 @@ Partial Public Class baobiao
         Dim zishsum As Double = 0
         Dim aa As Integer = 1
         Do
-            Dim cmd As New SqlClient.SqlCommand
             Dim sum5 As Double = 0
             Dim sum6 As Double = 0
             sqlConnection1.Open()
@@ -373,13 +360,11 @@ Partial Public Class baobiao
 
             Dim rows As Integer
             For rows = 0 To ds.Tables(0).Rows.Count - 1
-                Dim it As New ListViewItem
                 sum5 = Val(ds.Tables(0).Rows(rows).Item("zhichu")) + sum5
             Next
             zithsum = sum5 + zithsum
 
             For rows = 0 To ds.Tables(0).Rows.Count - 1
-                Dim it As New ListViewItem
                 sum6 = Val(ds.Tables(0).Rows(rows).Item("shouru")) + sum6
 
             Next
@@ -484,7 +469,6 @@ Partial Public Class baobiao
     ''' </summary>
     Public Sub rjshow()
 
-        Dim cmd As New SqlClient.SqlCommand
         Dim sql As String
         Dim sda As SqlClient.SqlDataAdapter
         Dim ds As DataSet
@@ -516,7 +500,6 @@ Partial Public Class baobiao
     ''' </summary>
     Public Sub rjallshow()
 
-        Dim cmd As New SqlClient.SqlCommand
         Dim sql As String
         Dim sda As SqlClient.SqlDataAdapter
         Dim ds As DataSet

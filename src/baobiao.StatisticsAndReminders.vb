@@ -43,7 +43,6 @@ Partial Public Class baobiao
     Private Sub tongji_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tongji.Click
         Dim today As Date
         '开始
-        Dim sqlCommand As New SqlCommand
         sqlConnection1.Open()
 
         Dim adpt As SqlDataAdapter
@@ -87,13 +86,6 @@ Partial Public Class baobiao
         If tx_title.Text <> "" And tx_ce.Text <> "" Then
 
 
-            Dim enddate As Date
-            Dim tijiaodate As Date
-
-            enddate = CDate(Format(tx_enddate.Value.Date, "yyyy-MM-dd"))
-
-            tijiaodate = CDate(Format(tx_dt.Value.Date, "yyyy-MM-dd"))
-
             cmd.CommandText = "INSERT tixing (tx_nameid,tx_title,tx_date,tx_ce,tx_tjdate,tx_enddate) VALUES (" _
             + "@tx_nameid,@tx_title,@tx_date,@tx_ce,@tx_tjdate,@tx_enddate" _
             + ")"
@@ -102,7 +94,7 @@ Partial Public Class baobiao
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("@tx_nameid", LoginForm1.UsernameTextBox.Text)
             cmd.Parameters.AddWithValue("@tx_title", Trim(tx_title.Text))
-            cmd.Parameters.AddWithValue("@tx_date", Format(tijiaodate, "yyyy-MM-dd"))
+            cmd.Parameters.AddWithValue("@tx_date", Format(tx_dt.Value.Date, "yyyy-MM-dd"))
             cmd.Parameters.AddWithValue("@tx_ce", tx_ce.Text)
             cmd.Parameters.AddWithValue("@tx_tjdate", Format(tx_dt.Value.Date, "yyyy-MM-dd"))
             cmd.Parameters.AddWithValue("@tx_enddate", Format(tx_enddate.Value.Date, "yyyy-MM-dd"))
@@ -124,7 +116,6 @@ Partial Public Class baobiao
         tx_list()
     End Sub
     Private Sub tx_list()
-        Dim sqlCommand As New SqlCommand
         sqlConnection1.Open()
 
         Dim sql1 As String
@@ -169,7 +160,6 @@ Partial Public Class baobiao
 
     End Sub
     Private Sub tx_del()
-        Dim sqlCommand As New SqlCommand
         sqlConnection1.Open()
 
         Dim sql1 As String

@@ -109,7 +109,6 @@ Public Class edit
         Dim iselrario As Integer
         If My.Computer.Network.IsAvailable() Then
             Dim sqlConnection1 As New SqlClient.SqlConnection(LoginForm1.yitenconn)
-            Dim tempListView As New ListView
             Dim cmd As New SqlClient.SqlCommand
             Dim reader As SqlClient.SqlDataReader
             cmd.CommandType = CommandType.Text
@@ -168,7 +167,6 @@ Public Class edit
         Dim iselrario As Integer
         If My.Computer.Network.IsAvailable() Then
             Dim sqlConnection1 As New SqlClient.SqlConnection(LoginForm1.yitenconn)
-            Dim tempListView As New ListView
             Dim cmd As New SqlClient.SqlCommand
             Dim reader As SqlClient.SqlDataReader
             cmd.CommandType = CommandType.Text
@@ -242,7 +240,6 @@ Public Class edit
         ErrorProvider1.Clear()
         TextBox4.Text = Val(TextBox4.Text)
 
-        Dim memo_sr As String = TextBox5.Text
         If RadioButton1.Checked Then
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "INSERT shouzhi (nameid,userdate,zhichu,xiangmu,memo) VALUES (@nameid,@userdate,@amount,@xiangmu,@memo)"
@@ -251,7 +248,7 @@ Public Class edit
             cmd.Parameters.AddWithValue("@userdate", Format(Me.DT1.Value.Date, "yyyy-MM-dd"))
             cmd.Parameters.AddWithValue("@amount", TextBox4.Text)
             cmd.Parameters.AddWithValue("@xiangmu", ComboBox2.Text)
-            cmd.Parameters.AddWithValue("@memo", memo_sr)
+            cmd.Parameters.AddWithValue("@memo", TextBox5.Text)
             cmd.Connection = sqlConnection1
             sqlConnection1.Open()
             Try
@@ -272,7 +269,7 @@ Public Class edit
                 cmd.Parameters.AddWithValue("@userdate", Format(Me.DT1.Value.Date, "yyyy-MM-dd"))
                 cmd.Parameters.AddWithValue("@amount", TextBox4.Text)
                 cmd.Parameters.AddWithValue("@xiangmu", ComboBox2.Text)
-                cmd.Parameters.AddWithValue("@memo", memo_sr)
+                cmd.Parameters.AddWithValue("@memo", TextBox5.Text)
                 cmd.Connection = sqlConnection1
                 sqlConnection1.Open()
                 Try
@@ -337,7 +334,6 @@ Public Class edit
                 If (numberFromDB <> numberAfterGenerate) Then
                     MsgBox("密码错误!")
                 Else
-                    Dim strTestResult As String = "Comparison Successful."
 
                     Dim hashConnection As New SqlClient.SqlConnection(LoginForm1.yitenconn)
                     Dim sqlcom As New SqlClient.SqlCommand

@@ -38,7 +38,6 @@ Public Class main
         ' Date.Today is turned into text with the current culture's date format.
         TextBox3.Text = Date.Today & "日记"
 
-        Dim cmd As New SqlCommand
 
         sqlConnection1.Open()
         Dim oleAdapter As SqlDataAdapter
@@ -81,7 +80,6 @@ Handles biaozhi.MouseDoubleClick
     End Sub
    
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim username1 As String
 
         ' Val gives 0 both for "0" and for text that does not start with a number, so both are
         ' refused. Negative amounts pass.
@@ -93,7 +91,6 @@ Handles biaozhi.MouseDoubleClick
             ' Writes back only the leading number Val read, for example "12.50元" becomes "12.5".
             ' That text is what goes into @jine.
             TextBox1.Text = Val(TextBox1.Text)
-            username1 = TextBox2.Text
             If RadioButton1.Checked = True Then
                 With cmd
                     .CommandType = CommandType.Text
@@ -105,7 +102,7 @@ Handles biaozhi.MouseDoubleClick
                     .Parameters.AddWithValue("@userdate", Format(DateTimePicker1.Value.Date, "yyyy-MM-dd"))
                     .Parameters.AddWithValue("@jine", TextBox1.Text)
                     .Parameters.AddWithValue("@xiangmu", ComboBox1.Text)
-                    .Parameters.AddWithValue("@memo", username1)
+                    .Parameters.AddWithValue("@memo", TextBox2.Text)
                     .Connection = sqlConnection1
                     sqlConnection1.Open()
                     Try
@@ -128,7 +125,7 @@ Handles biaozhi.MouseDoubleClick
                     .Parameters.AddWithValue("@userdate", Format(DateTimePicker1.Value.Date, "yyyy-MM-dd"))
                     .Parameters.AddWithValue("@jine", TextBox1.Text)
                     .Parameters.AddWithValue("@xiangmu", ComboBox1.Text)
-                    .Parameters.AddWithValue("@memo", username1)
+                    .Parameters.AddWithValue("@memo", TextBox2.Text)
                     .Connection = sqlConnection1
                     sqlConnection1.Open()
                     Try
@@ -165,7 +162,6 @@ Handles biaozhi.MouseDoubleClick
     ''' reloads on both.
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        Dim cmd As New SqlCommand
 
         sqlConnection1.Open()
         Dim oleAdapter As SqlDataAdapter
@@ -182,7 +178,6 @@ Handles biaozhi.MouseDoubleClick
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        Dim cmd As New SqlCommand
 
         sqlConnection1.Open()
         Dim oleAdapter As SqlDataAdapter
@@ -218,7 +213,6 @@ Handles biaozhi.MouseDoubleClick
     ''' Lists up to 4 reminder titles in tx_grid. Dates are passed as yyyy-MM-dd strings.
     ''' </summary>
     Private Sub tixinglist()
-        Dim cmd As New SqlClient.SqlCommand
         sqlConnection1.Open()
         Dim oleAdapter As SqlDataAdapter
         Dim sql As String = "select top 4 id,tx_title from [tixing] where (tx_nameid=@nameid or tx_nameid='admin') and tx_tjdate<=@today  and tx_enddate>=@today"

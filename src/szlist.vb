@@ -3,7 +3,6 @@ Imports System.Data.SqlClient
 Public Class szlist
 
     Dim sqlConnection1 As New SqlConnection(LoginForm1.yitenconn)
-    Dim cmd As New SqlCommand
 
     Private Sub addBu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addBu.Click
         '添加收支
@@ -27,7 +26,6 @@ Public Class szlist
     End Sub
 
     Private Sub delcl()    '清除
-        Dim cmd As New SqlCommand
         sqlConnection1.Open()
         Dim strSql As String = "delete from  shouzhi where id=@id"
         Dim sda As New SqlDataAdapter(strSql, sqlConnection1)
@@ -46,7 +44,6 @@ Public Class szlist
 
     Sub showcl()  '载入收支数据    
         szDGV.DataSource = Nothing
-        Dim cmd As New SqlCommand
         sqlConnection1.Open()
         ' Both bounds are the chosen days at midnight, so a userdate with a later time on the Dt2
         ' day falls outside the range.
@@ -80,7 +77,6 @@ Public Class szlist
         sumcl() '显示选定月份金额
     End Sub
     Public Sub allshow()  '显示所有月份金额
-        Dim cmd As New SqlCommand
         sqlConnection1.Open()
         Dim strSql As String = "select * from shouzhi where nameid=@nameid order by userdate desc"
         Dim sda As New SqlDataAdapter(strSql, sqlConnection1)
@@ -92,7 +88,6 @@ Public Class szlist
         Dim shouru As Double
         Dim i As Integer
         For i = 0 To ds.Tables(0).Rows.Count - 1
-            Dim itm As New ListViewItem
             ' Val takes the leading number of each value and gives 0 when there is none.
             zhichu = Val(ds.Tables(0).Rows(i)("zhichu")) + zhichu
         Next
@@ -100,7 +95,6 @@ Public Class szlist
         ' Label6 keep their last values.
         Label2.Text = "当月支出：" + Str(zhichu)
         For i = 0 To ds.Tables(0).Rows.Count - 1
-            Dim itm As New ListViewItem
             shouru = Val(ds.Tables(0).Rows(i)("shouru")) + shouru
         Next
         Label1.Text = "当月收入：" + Str(shouru)
@@ -127,7 +121,6 @@ Public Class szlist
 
 
     Private Sub sumcl()  '指定时间所记金额
-        Dim cmd As New SqlCommand
         sqlConnection1.Open()
         Dim strSql As String = "select * from shouzhi where nameid=@nameid and userdate>=@date1 and userdate<=@date2 order by userdate desc"
         Dim sda As New SqlDataAdapter(strSql, sqlConnection1)
@@ -141,12 +134,10 @@ Public Class szlist
         Dim shouru As Double
         Dim i As Integer
         For i = 0 To ds.Tables(0).Rows.Count - 1    '指定时间支出统计
-            Dim itm As New ListViewItem
             zhichu = Val(ds.Tables(0).Rows(i)("zhichu")) + zhichu
         Next
         Label2.Text = "当月支出：" + Str(zhichu)
         For i = 0 To ds.Tables(0).Rows.Count - 1     '指定时间收入统计
-            Dim itm As New ListViewItem
             shouru = Val(ds.Tables(0).Rows(i)("shouru")) + shouru
         Next
         Label1.Text = "当月收入：" + Str(shouru)
@@ -155,7 +146,6 @@ Public Class szlist
     End Sub
 
     Private Sub zsumcl()  '总金额统计
-        Dim cmd As New SqlCommand
         sqlConnection1.Open()
         Dim strSql As String = "select * from shouzhi where nameid=@nameid order by nameid desc"
         Dim sda As New SqlDataAdapter(strSql, sqlConnection1)
@@ -167,12 +157,10 @@ Public Class szlist
         Dim shouru As Double
         Dim i As Integer
         For i = 0 To ds.Tables(0).Rows.Count - 1
-            Dim itm As New ListViewItem
             zhichu = Val(ds.Tables(0).Rows(i)("zhichu")) + zhichu
         Next
         Label5.Text = "总 支 出：" + Str(zhichu)
         For i = 0 To ds.Tables(0).Rows.Count - 1
-            Dim itm As New ListViewItem
             shouru = Val(ds.Tables(0).Rows(i)("shouru")) + shouru
         Next
         Label4.Text = "总 收 入：" + Str(shouru)

@@ -17,7 +17,6 @@ Public Class xiangmu
         Dim da As SqlDataAdapter
         Dim Ds As DataSet
         Dim SQLstr As String
-        Dim SQLcmd As New SqlCommand
         sqlConnection1.Open()
         SQLstr = "select * from xiangmu where username=@username and  shouzhi='0'  order by username desc"
         da = New SqlDataAdapter(SQLstr, sqlConnection1)
@@ -38,7 +37,6 @@ Public Class xiangmu
         Dim da As SqlDataAdapter
         Dim Ds As DataSet
         Dim SQLstr As String
-        Dim SQLcmd As New SqlCommand
         sqlConnection1.Open()
         SQLstr = "select * from xiangmu where username=@username and  shouzhi='1'  order by username desc"
         da = New SqlDataAdapter(SQLstr, sqlConnection1)
@@ -61,7 +59,6 @@ Public Class xiangmu
         Dim da As SqlDataAdapter
         Dim Ds As DataSet
         Dim SQLstr As String
-        Dim SQLcmd As New SqlCommand
         Dim sh As String
         If RadioButton2.Checked Then
             sh = "1"
