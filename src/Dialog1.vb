@@ -29,11 +29,11 @@ Public Class Dialog1
     Private Sub xiangmulist()
         Dim sqlConnection1 As New SqlConnection(LoginForm1.yitenconn)
         Dim sql As String = "select * from xiangmu where username=@username and shouzhi=@shouzhi order by username desc"
-        Dim oleAdapter As New SqlDataAdapter(sql, sqlConnection1)
-        oleAdapter.SelectCommand.Parameters.AddWithValue("@username", LoginForm1.UsernameTextBox.Text)
-        oleAdapter.SelectCommand.Parameters.AddWithValue("@shouzhi", If(RadioButton2.Checked, "1", "0"))
+        Dim sda As New SqlDataAdapter(sql, sqlConnection1)
+        sda.SelectCommand.Parameters.AddWithValue("@username", LoginForm1.UsernameTextBox.Text)
+        sda.SelectCommand.Parameters.AddWithValue("@shouzhi", If(RadioButton2.Checked, "1", "0"))
         Dim ds As New DataSet()
-        oleAdapter.Fill(ds, "biao")
+        sda.Fill(ds, "biao")
         ComboBox1.DataSource = ds.Tables("biao")
         ComboBox1.DisplayMember = "xiangmu"
     End Sub

@@ -127,9 +127,9 @@ Public Class LoginForm1
         Me.Hide()
     End Sub
     Private Sub LoginForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim icon As New Conn
-        yitenconn = icon.Ret("aa")
-        Me.yitenacc = icon.Retacc("bb")
+        Dim conn As New Conn
+        yitenconn = conn.Ret("aa")
+        Me.yitenacc = conn.Retacc("bb")
     End Sub
 
 End Class

@@ -184,10 +184,10 @@ Partial Public Class baobiao
         Dim jet As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=db/123.mdb;" & _
                  "User ID=admin;Password=;Jet OLEDB:Database Password=<db-password>"
         odc = New OleDbConnection(jet)
-        Dim ds10 As New DataSet
+        Dim ds As New DataSet
         oda = New OleDbDataAdapter("select * from class ", odc)
-        oda.Fill(ds10, "class")
-        tjxiangmu.DataSource = ds10.Tables("class")
+        oda.Fill(ds, "class")
+        tjxiangmu.DataSource = ds.Tables("class")
         tjxiangmu.DisplayMember = "xiangmu"
         odc.Open()
         odc.Close()

@@ -46,7 +46,7 @@ Public Class edit
         tx_email.Text = Trim(LoginForm1.email)
         Me.ListView1.SmallImageList = Me.ImageList1
         Me.PB1.Image = main.PB1.Image
-        zhichuxiangnmu()
+        zhichuxiangmu()
         zidongzhouqi()
     End Sub
 
@@ -57,17 +57,17 @@ Public Class edit
     End Sub
 
 
-    Private Sub zhichuxiangnmu()
+    Private Sub zhichuxiangmu()
 
-        Dim bankConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=db/123.mdb;User ID=admin;Password=;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
-        Dim bankDataSet As New DataSet
-        Dim bank01Command As New OleDbDataAdapter("select * from class where shouzhi='2'", bankConnection)
+        Dim odc As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=db/123.mdb;User ID=admin;Password=;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+        Dim ds As New DataSet
+        Dim oda As New OleDbDataAdapter("select * from class where shouzhi='2'", odc)
 
-        bank01Command.Fill(bankDataSet, "class")
-        Me.ComboBox2.DataSource = bankDataSet.Tables("class")
+        oda.Fill(ds, "class")
+        Me.ComboBox2.DataSource = ds.Tables("class")
         Me.ComboBox2.DisplayMember = "xiangmu"
-        bankConnection.Open()
-        bankConnection.Close()
+        odc.Open()
+        odc.Close()
 
     End Sub
 
@@ -215,19 +215,19 @@ Public Class edit
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        zhichuxiangnmu()
+        zhichuxiangmu()
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        Dim bankConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=db/123.mdb;User ID=admin;Password=;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
-        Dim bankDataSet As New DataSet
-        Dim bank01Command As New OleDbDataAdapter("select * from class where shouzhi='1'", bankConnection)
+        Dim odc As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=db/123.mdb;User ID=admin;Password=;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+        Dim ds As New DataSet
+        Dim oda As New OleDbDataAdapter("select * from class where shouzhi='1'", odc)
 
-        bank01Command.Fill(bankDataSet, "class")
-        Me.ComboBox2.DataSource = bankDataSet.Tables("class")
+        oda.Fill(ds, "class")
+        Me.ComboBox2.DataSource = ds.Tables("class")
         Me.ComboBox2.DisplayMember = "xiangmu"
-        bankConnection.Open()
-        bankConnection.Close()
+        odc.Open()
+        odc.Close()
 
     End Sub
 

@@ -40,14 +40,14 @@ Public Class main
 
 
         sqlConnection1.Open()
-        Dim oleAdapter As SqlDataAdapter
+        Dim sda As SqlDataAdapter
 
         ' Expense is checked by default, so the first category list loaded is the shouzhi='0' one.
         Dim sql As String = "select * from xiangmu where username=@username and  shouzhi='0'  order by username desc"
-        oleAdapter = New SqlDataAdapter(sql, sqlConnection1)
-        oleAdapter.SelectCommand.Parameters.AddWithValue("@username", LoginForm1.UsernameTextBox.Text)
+        sda = New SqlDataAdapter(sql, sqlConnection1)
+        sda.SelectCommand.Parameters.AddWithValue("@username", LoginForm1.UsernameTextBox.Text)
         Dim ds As New DataSet()
-        oleAdapter.Fill(ds, "biao")
+        sda.Fill(ds, "biao")
         sqlConnection1.Close()
         ComboBox1.DataSource = ds.Tables("biao")
         ComboBox1.DisplayMember = "xiangmu"
@@ -164,14 +164,14 @@ Handles biaozhi.MouseDoubleClick
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
 
         sqlConnection1.Open()
-        Dim oleAdapter As SqlDataAdapter
+        Dim sda As SqlDataAdapter
 
         ' Income categories are the shouzhi='1' rows.
         Dim sql As String = "select * from xiangmu where username=@username and  shouzhi='1'  order by username desc"
-        oleAdapter = New SqlDataAdapter(sql, sqlConnection1)
-        oleAdapter.SelectCommand.Parameters.AddWithValue("@username", LoginForm1.UsernameTextBox.Text)
+        sda = New SqlDataAdapter(sql, sqlConnection1)
+        sda.SelectCommand.Parameters.AddWithValue("@username", LoginForm1.UsernameTextBox.Text)
         Dim ds As New DataSet()
-        oleAdapter.Fill(ds, "biao")
+        sda.Fill(ds, "biao")
         sqlConnection1.Close()
         ComboBox1.DataSource = ds.Tables("biao")
         ComboBox1.DisplayMember = "xiangmu"
@@ -180,13 +180,13 @@ Handles biaozhi.MouseDoubleClick
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
         sqlConnection1.Open()
-        Dim oleAdapter As SqlDataAdapter
+        Dim sda As SqlDataAdapter
 
         Dim sql As String = "select * from xiangmu where username=@username and  shouzhi='0'  order by username desc"
-        oleAdapter = New SqlDataAdapter(sql, sqlConnection1)
-        oleAdapter.SelectCommand.Parameters.AddWithValue("@username", LoginForm1.UsernameTextBox.Text)
+        sda = New SqlDataAdapter(sql, sqlConnection1)
+        sda.SelectCommand.Parameters.AddWithValue("@username", LoginForm1.UsernameTextBox.Text)
         Dim ds As New DataSet()
-        oleAdapter.Fill(ds, "biao")
+        sda.Fill(ds, "biao")
         sqlConnection1.Close()
         ComboBox1.DataSource = ds.Tables("biao")
         ComboBox1.DisplayMember = "xiangmu"
@@ -214,13 +214,13 @@ Handles biaozhi.MouseDoubleClick
     ''' </summary>
     Private Sub tixinglist()
         sqlConnection1.Open()
-        Dim oleAdapter As SqlDataAdapter
+        Dim sda As SqlDataAdapter
         Dim sql As String = "select top 4 id,tx_title from [tixing] where (tx_nameid=@nameid or tx_nameid='admin') and tx_tjdate<=@today  and tx_enddate>=@today"
-        oleAdapter = New SqlDataAdapter(sql, sqlConnection1)
-        oleAdapter.SelectCommand.Parameters.AddWithValue("@nameid", LoginForm1.UsernameTextBox.Text)
-        oleAdapter.SelectCommand.Parameters.AddWithValue("@today", Format(My.Computer.Clock.LocalTime, "yyyy-MM-dd"))
+        sda = New SqlDataAdapter(sql, sqlConnection1)
+        sda.SelectCommand.Parameters.AddWithValue("@nameid", LoginForm1.UsernameTextBox.Text)
+        sda.SelectCommand.Parameters.AddWithValue("@today", Format(My.Computer.Clock.LocalTime, "yyyy-MM-dd"))
         Dim ds As New DataSet()
-        oleAdapter.Fill(ds, "biao")
+        sda.Fill(ds, "biao")
 
         tx_grid.DataSource = ds.Tables("biao")
         sqlConnection1.Close()
